@@ -106,4 +106,203 @@ Partial Public Class frmMain
     Friend WithEvents mnuPHelp As System.Windows.Forms.MenuItem
     Friend WithEvents pctImage As System.Windows.Forms.PictureBox
 
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Dim DaysUsed As Integer
+
+        If DateGood(30, DaysUsed) Then
+            _frmExpired.ShowText("Day " & DaysUsed & " of 30", False)
+            ' Maybe Later hides the dialog instead of closing it, and Mono then leaves this window disabled.
+            Enabled = True
+        Else
+            _frmExpired.ShowText("Demo Version has expired", True)
+        End If
+
+    End Sub
+
+    Private Sub btnLoadImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadImage.Click, mnuLImage.Click
+
+        If dlgLoad.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim Original As Image = Image.FromFile(dlgLoad.FileName)
+        OriginalPixelFormat = Original.PixelFormat
+        If LCase(System.IO.Path.GetExtension(dlgLoad.FileName)) = ".bmp" Then SuggestedFormat = "bmp" Else SuggestedFormat = "png"
+        ' A 32-bit copy can have its pixels set, and the file is not kept open.
+        pctImage.Image = New Bitmap(Original)
+        Original.Dispose()
+        txtImageName.Text = System.IO.Path.GetFileName(dlgLoad.FileName)
+        lblRem.Text = CStr(Capacity())
+        Zoom(1)
+
+    End Sub
+
+    Private Sub btnSaveAs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveAs.Click, mnuSImage.Click
+
+        If pctImage.Image Is Nothing Then
+            MsgBox("Please load an image first.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        If SuggestedFormat = "bmp" Then
+            dlgSave.Filter = "Bitmap Image (*.bmp)|*.bmp|PNG Image (*.png)|*.png"
+        Else
+            dlgSave.Filter = "PNG Image (*.png)|*.png|Bitmap Image (*.bmp)|*.bmp"
+        End If
+        dlgSave.FilterIndex = 1
+        If dlgSave.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim Chosen As ImageFormat = ImageFormat.Png
+        If LCase(System.IO.Path.GetExtension(dlgSave.FileName)) = ".bmp" Then Chosen = ImageFormat.Bmp
+        Dim Saved As PixelFormat = OriginalPixelFormat
+        If (Saved And PixelFormat.Indexed) <> 0 Then Saved = PixelFormat.Format24bppRgb
+        Dim Copy As New Bitmap(pctImage.Image.Width, pctImage.Image.Height, Saved)
+        Dim Painter As Graphics = Graphics.FromImage(Copy)
+        Painter.DrawImage(pctImage.Image, New Rectangle(0, 0, Copy.Width, Copy.Height))
+        Painter.Dispose()
+        Copy.Save(dlgSave.FileName, Chosen)
+        Copy.Dispose()
+
+    End Sub
+
+    Private Sub mnu1X_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu1X.Click, btn1X.Click
+        Zoom(1)
+    End Sub
+
+    Private Sub mnu2X_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu2X.Click, btn2X.Click
+        Zoom(2)
+    End Sub
+
+    Private Sub mnu3X_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu3X.Click, btn3X.Click
+        Zoom(3)
+    End Sub
+
+    Private Sub mnu4X_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu4X.Click, btn4X.Click
+        Zoom(4)
+    End Sub
+
+    Private Sub Zoom(ByVal Factor As Integer)
+
+        Dim Items() As MenuItem = {mnu1X, mnu2X, mnu3X, mnu4X}
+        Dim Buttons() As RadioButton = {btn1X, btn2X, btn3X, btn4X}
+
+        For i As Integer = 0 To 3
+            Items(i).Checked = (i + 1 = Factor)
+            Buttons(i).Checked = (i + 1 = Factor)
+        Next
+        If Not pctImage.Image Is Nothing Then
+            pctImage.Size = New Size(pctImage.Image.Width * Factor, pctImage.Image.Height * Factor)
+        End If
+
+    End Sub
+
+    'How many letters the picture can hold: 32 pixels for the count, then 16 pixels a letter.
+    Private Function Capacity() As Integer
+
+        Capacity = (pctImage.Image.Width * pctImage.Image.Height - 32) \ 16
+
+    End Function
+
+    'Writes Count bits of Value, most significant first, into the lowest red bits from pixel Start on.
+    Private Sub WriteBits(ByVal Picture As Bitmap, ByVal Start As Integer, ByVal Value As Integer, ByVal Count As Integer)
+
+        Dim Pixel As Color, X As Integer, Y As Integer
+
+        For i As Integer = 0 To Count - 1
+            X = (Start + i) Mod Picture.Width
+            Y = (Start + i) \ Picture.Width
+            Pixel = Picture.GetPixel(X, Y)
+            Picture.SetPixel(X, Y, Color.FromArgb(Pixel.A, (Pixel.R And &HFE) Or ((Value >> (Count - 1 - i)) And 1), Pixel.G, Pixel.B))
+        Next
+
+    End Sub
+
+    Private Function ReadBits(ByVal Picture As Bitmap, ByVal Start As Integer, ByVal Count As Integer) As Integer
+
+        ReadBits = 0
+        For i As Integer = 0 To Count - 1
+            ReadBits = (ReadBits << 1) Or (Picture.GetPixel((Start + i) Mod Picture.Width, (Start + i) \ Picture.Width).R And 1)
+        Next
+
+    End Function
+
+    Private Sub btnEncrypt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEncrypt.Click, mnuEMessage.Click
+
+        Dim Message As String = txtMessage.Text, KeyWord As String = txtKeyWord.Text
+
+        If pctImage.Image Is Nothing Then
+            MsgBox("Please load an image first.", MsgBoxStyle.Exclamation)
+        ElseIf KeyWord = "" Then
+            MsgBox("Please type a Key Word.", MsgBoxStyle.Exclamation)
+        ElseIf Message = "" Then
+            MsgBox("Please type a message.", MsgBoxStyle.Exclamation)
+        ElseIf Len(Message) > Capacity() Then
+            MsgBox("The message is too long: this image holds " & Capacity() & " letters.", MsgBoxStyle.Exclamation)
+        Else
+            pgsBar.Minimum = 0
+            pgsBar.Maximum = Len(Message)
+            pgsBar.Value = 0
+            lblStep.Text = "Writing the letter count..."
+            lblStep.Refresh()
+            WriteBits(pctImage.Image, 0, Len(Message), 32)
+            lblStep.Text = "Writing the message..."
+            lblStep.Refresh()
+            For i As Integer = 0 To Len(Message) - 1
+                WriteBits(pctImage.Image, 32 + i * 16, AscW(Message.Chars(i)) Xor AscW(KeyWord.Chars(i Mod Len(KeyWord))), 16)
+                pgsBar.Value = i + 1
+            Next
+            lblStep.Text = "Message encrypted."
+            lblRem.Text = CStr(Capacity() - Len(Message))
+            pctImage.Refresh()
+        End If
+
+    End Sub
+
+    Private Sub btnDecrypt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDecrypt.Click, mnuDMessage.Click
+
+        Dim Count As Integer, Message As String = "", KeyWord As String = txtKeyWord.Text
+
+        If pctImage.Image Is Nothing Then
+            MsgBox("Please load an image first.", MsgBoxStyle.Exclamation)
+        ElseIf KeyWord = "" Then
+            MsgBox("Please type a Key Word.", MsgBoxStyle.Exclamation)
+        Else
+            Count = ReadBits(pctImage.Image, 0, 32)
+            If Count < 1 Or Count > Capacity() Then
+                MsgBox("No message was found in this image.", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+            For i As Integer = 0 To Count - 1
+                Message &= ChrW(ReadBits(pctImage.Image, 32 + i * 16, 16) Xor AscW(KeyWord.Chars(i Mod Len(KeyWord))))
+            Next
+            txtMessage.Text = Message
+            lblStep.Text = "Message decrypted."
+        End If
+
+    End Sub
+
+    Private Sub mnuGChan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGChan.Click, btnGreen.Click, mnuBChan.Click, btnBlue.Click, mnuAuto.Click, btnAuto.Click, chbSecure.Click, chbSecureWord.Click
+
+        ' The demo keeps the red channel and no secure mode; these open in the full version only.
+        _frmDemo.ShowDialog()
+        ' Mono checks a radio button when it is clicked even with AutoCheck off: Red stays the channel.
+        btnGreen.Checked = False
+        btnBlue.Checked = False
+        btnRed.Checked = True
+
+    End Sub
+
+    Private Sub mnuPHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPHelp.Click
+
+        MsgBox("To hide a message:" & vbCrLf & _
+            "1. Load a picture (Load Image)." & vbCrLf & _
+            "2. Type a Key Word and your message." & vbCrLf & _
+            "3. Click Encrypt." & vbCrLf & _
+            "4. Save the picture with Save As." & vbCrLf & vbCrLf & _
+            "To read a message: load the picture, type the same Key Word and click Decrypt.", MsgBoxStyle.Information, "Picssage Help")
+
+    End Sub
+
+    Private Sub mnuAUs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAUs.Click
+
+        _frmAbout.ShowDialog()
+
+    End Sub
+
 End Class

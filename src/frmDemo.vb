@@ -1,0 +1,3 @@
+Public Class frmDemo
+
+End Class
