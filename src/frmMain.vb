@@ -263,7 +263,8 @@ Partial Public Class frmMain
         ElseIf KeyWord = "" Then
             MsgBox("Please type a Key Word.", MsgBoxStyle.Exclamation)
         Else
-            Count = ReadBits(pctImage.Image, 0, 32)
+            ' A picture of fewer than 32 pixels has no room for the count.
+            If Capacity() > 0 Then Count = ReadBits(pctImage.Image, 0, 32)
             If Count < 1 Or Count > Capacity() Then
                 MsgBox("No message was found in this image.", MsgBoxStyle.Exclamation)
                 Exit Sub

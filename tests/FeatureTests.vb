@@ -37,7 +37,7 @@ Public Class FeatureTests
                                                                           Main._frmAbout.btnOK.PerformClick()
                                                                       End Sub))
             Assert.Contains("Picssage", Text)
-            Assert.Contains(Application.ProductVersion, Text)
+            Assert.Contains("Version " & FileVersionInfo.GetVersionInfo(GetType(frmMain).Assembly.Location).ProductVersion, Text)
             Assert.Contains("www.vendor-site.example", Text)
             Assert.False(Main._frmAbout.Visible)
         End Using

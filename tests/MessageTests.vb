@@ -82,6 +82,8 @@ Public Class MessageTests
             Assert.Contains("No message", MessageOf(Sub() Main.btnDecrypt.PerformClick()))
             Assert.Equal("Eleven char", Main.txtMessage.Text)
             Assert.Equal(Before, Pixels(Main.pctImage.Image))
+            ChooseFile(Sub() Main.btnLoadImage.PerformClick(), MakePicture("dot.png", ImageFormat.Png, 5, 5))
+            Assert.Contains("No message", MessageOf(Sub() Main.btnDecrypt.PerformClick()))
         End Using
     End Sub
 

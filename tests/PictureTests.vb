@@ -68,6 +68,7 @@ Public Class PictureTests
             ChooseFile(Sub() Main.btnLoadImage.PerformClick(), MakePicture("face.jpg", ImageFormat.Jpeg, 30, 20))
             Main.mnu3X.PerformClick()
             Assert.Equal(New Size(90, 60), Main.pctImage.Size)
+            Assert.Equal(Point.Empty, Main.pctImage.Location)
             Assert.True(Main.mnu3X.Checked And Main.btn3X.Checked)
             Assert.False(Main.mnu1X.Checked Or Main.btn1X.Checked)
             Main.btn2X.PerformClick()

@@ -20,25 +20,28 @@ Friend Module Ui
         Return Main
     End Function
 
-    ' Runs Click; Act gets the modal dialog that it opens. Returns whether one opened.
+    ' Runs Click; Act gets the modal dialog that it opens, once it has been shown for a while (Mono's
+    ' file dialogs fill their lists after they appear). Returns whether one opened.
     Function WithDialog(ByVal Click As Action, ByVal Act As Action(Of Form)) As Boolean
-        Dim Seen As Boolean = False
+        Dim Seen As Form = Nothing
         Dim Tick As New Timer()
-        Tick.Interval = 50
+        Tick.Interval = 300
         AddHandler Tick.Tick, Sub()
                                   Dim Dialog As Form = Nothing
                                   For Each Open As Form In Application.OpenForms
                                       If Open.Modal AndAlso Open.Visible Then Dialog = Open
                                   Next
-                                  If Dialog Is Nothing Then Exit Sub
+                                  If Dialog Is Nothing Or Dialog IsNot Seen Then
+                                      Seen = Dialog
+                                      Exit Sub
+                                  End If
                                   Tick.Stop()
-                                  Seen = True
                                   Act(Dialog)
                               End Sub
         Tick.Start()
         Click()
         Tick.Dispose()
-        Return Seen
+        Return Seen IsNot Nothing
     End Function
 
     ' The text of the message box that Click opens ("" when none opens); the box is closed.
@@ -65,9 +68,12 @@ Friend Module Ui
         Next
     End Sub
 
+    ' A folder of this run's own, so that the file dialogs list few files.
+    Private ReadOnly Folder As String = System.IO.Directory.CreateDirectory(System.IO.Path.Combine(System.IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+
     ' A picture of Width x Height with varied colours, saved in Format.
     Function MakePicture(ByVal Name As String, ByVal Format As ImageFormat, ByVal Width As Integer, ByVal Height As Integer) As String
-        Dim FileName As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & "-" & Name)
+        Dim FileName As String = System.IO.Path.Combine(Folder, Guid.NewGuid().ToString("N") & "-" & Name)
         Using Picture As New Bitmap(Width, Height, PixelFormat.Format24bppRgb)
             For i As Integer = 0 To Width * Height - 1
                 Picture.SetPixel(i Mod Width, i \ Width, Color.FromArgb((i * 37) Mod 256, (i * 11) Mod 256, (i * 5) Mod 256))
