@@ -6,7 +6,7 @@ Public Class FeatureTests
             Dim Clicks() As Action = {Sub() Main.mnuGChan.PerformClick(), Sub() Main.btnGreen.PerformClick(),
                 Sub() Main.mnuBChan.PerformClick(), Sub() Main.btnBlue.PerformClick(),
                 Sub() Main.mnuAuto.PerformClick(), Sub() Main.btnAuto.PerformClick(),
-                Sub() Click(Main.chbSecure), Sub() Click(Main.chbSecureWord)}
+                Sub() Raise(Main.chbSecure, "OnClick", EventArgs.Empty), Sub() Raise(Main.chbSecureWord, "OnClick", EventArgs.Empty)}
             For Each Feature As Action In Clicks
                 Dim Text As String = ""
                 Assert.True(WithDialog(Feature, Sub(Dialog)
@@ -21,11 +21,6 @@ Public Class FeatureTests
             Assert.False(Main.chbSecure.Checked Or Main.chbSecureWord.Checked)
             Assert.True(Main.Enabled)
         End Using
-    End Sub
-
-    ' A check box has no PerformClick: this raises its Click as a mouse click does.
-    Private Sub Click(ByVal Box As CheckBox)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Box, New Object() {EventArgs.Empty})
     End Sub
 
     <Fact>

@@ -68,6 +68,11 @@ Friend Module Ui
         Next
     End Sub
 
+    ' Raises an event of a control that has no PerformClick, as the mouse does, through its On method.
+    Sub Raise(ByVal Target As Control, ByVal OnMethod As String, ByVal Args As EventArgs)
+        Target.GetType().GetMethod(OnMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, New Object() {Args})
+    End Sub
+
     ' A folder of this run's own, so that the file dialogs list few files.
     Private ReadOnly Folder As String = System.IO.Directory.CreateDirectory(System.IO.Path.Combine(System.IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
 
