@@ -152,10 +152,14 @@ Partial Public Class frmMain
         If LCase(System.IO.Path.GetExtension(dlgSave.FileName)) = ".bmp" Then Chosen = ImageFormat.Bmp
         Dim Saved As PixelFormat = OriginalPixelFormat
         If (Saved And PixelFormat.Indexed) <> 0 Then Saved = PixelFormat.Format24bppRgb
-        Dim Copy As New Bitmap(pctImage.Image.Width, pctImage.Image.Height, Saved)
-        Dim Painter As Graphics = Graphics.FromImage(Copy)
-        Painter.DrawImage(pctImage.Image, New Rectangle(0, 0, Copy.Width, Copy.Height))
-        Painter.Dispose()
+        ' Copied pixel by pixel: drawing would blend a clear pixel away, and its red value with it.
+        Dim Picture As Bitmap = pctImage.Image
+        Dim Copy As New Bitmap(Picture.Width, Picture.Height, Saved)
+        For Y As Integer = 0 To Picture.Height - 1
+            For X As Integer = 0 To Picture.Width - 1
+                Copy.SetPixel(X, Y, Picture.GetPixel(X, Y))
+            Next
+        Next
         Copy.Save(dlgSave.FileName, Chosen)
         Copy.Dispose()
 
