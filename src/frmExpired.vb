@@ -42,7 +42,7 @@ Public Class frmExpired
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuy2.Click
+    Private Sub btnBuy2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuy2.Click
 
         System.Diagnostics.Process.Start("https://www.plimus.com/jsp/buynow.jsp?contractId=CONTRACT_ID")
 
