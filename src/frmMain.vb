@@ -282,7 +282,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub mnuGChan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGChan.Click, btnGreen.Click, mnuBChan.Click, btnBlue.Click, mnuAuto.Click, btnAuto.Click, chbSecure.Click, chbSecureWord.Click
+    Private Sub FullVersion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGChan.Click, btnGreen.Click, mnuBChan.Click, btnBlue.Click, mnuAuto.Click, btnAuto.Click, chbSecure.Click, chbSecureWord.Click
 
         ' The demo keeps the red channel and no secure mode; these open in the full version only.
         _frmDemo.ShowDialog()
